@@ -22,12 +22,11 @@ Public Class KeyConfigTests
             f.luckuptxt, f.luckuptxt_code, f.luckdowntxt, f.luckdowntxt_code, f.usetxt, f.usetxt_code}.Select(Function(t) t.Text).ToArray()
     End Function
 
-    ' What getkey's KeyDown does with a key, after a DoubleClick has named the field.
+    ' Hands a key to getkey's KeyDown, after a DoubleClick has named the field.
     Private Shared Sub PressKey(ByVal field As String, ByVal code As Integer)
         posofkey__keyconfig = field
-        GetKeyCode__keyconfig = code
-        do_rename()
-        edittxt(GetKeyCode__keyconfig, keyrealname__keyconfig)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(New getkey, {New KeyEventArgs(CType(code, Keys))})
     End Sub
 
     Private Shared Function TempFolder() As String
@@ -68,6 +67,13 @@ Public Class KeyConfigTests
             closer.Start()
             PressKey("usetxt", 87)
             Assert.Equal("Hinweis", notice)
+            Assert.Equal(shipped, Fields(form))
+            ' F1 has no name in do_rename: it is neither refused nor bound.
+            notice = Nothing
+            closer.Start()
+            PressKey("usetxt", 112)
+            closer.Stop()
+            Assert.Null(notice)
             Assert.Equal(shipped, Fields(form))
         End Using
     End Sub
