@@ -22,32 +22,35 @@ Module read_config_mod
     ''' </summary>
     Public Sub read_co()
         FileOpen(1, pathofconfig & "/controlconfig.ini", OpenMode.Input)
-        Input(1, my_dummy_co)
-        Input(1, forward_co)
-        Input(1, my_dummy_co)
-        Input(1, backward_co)
-        Input(1, my_dummy_co)
-        Input(1, moveleft_co)
-        Input(1, my_dummy_co)
-        Input(1, moveright_co)
+        Try
+            Input(1, my_dummy_co)
+            Input(1, forward_co)
+            Input(1, my_dummy_co)
+            Input(1, backward_co)
+            Input(1, my_dummy_co)
+            Input(1, moveleft_co)
+            Input(1, my_dummy_co)
+            Input(1, moveright_co)
 
-        Input(1, my_dummy_co)
-        Input(1, duck_co)
+            Input(1, my_dummy_co)
+            Input(1, duck_co)
 
-        Input(1, my_dummy_co)
-        Input(1, jump_co)
+            Input(1, my_dummy_co)
+            Input(1, jump_co)
 
-        Input(1, my_dummy_co)
-        Input(1, firstfire_co)
-        Input(1, my_dummy_co)
-        Input(1, seconfire_co)
-        Input(1, my_dummy_co)
-        Input(1, lokup_co)
-        Input(1, my_dummy_co)
-        Input(1, lokdown_co)
-        Input(1, my_dummy_co)
-        Input(1, use_co)
-        FileClose(1)
+            Input(1, my_dummy_co)
+            Input(1, firstfire_co)
+            Input(1, my_dummy_co)
+            Input(1, seconfire_co)
+            Input(1, my_dummy_co)
+            Input(1, lokup_co)
+            Input(1, my_dummy_co)
+            Input(1, lokdown_co)
+            Input(1, my_dummy_co)
+            Input(1, use_co)
+        Finally
+            FileClose(1)
+        End Try
 
 
         ' Drops the last skipped name.
