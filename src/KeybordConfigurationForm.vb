@@ -36,8 +36,7 @@ Public Class KeybordConfigurationForm
     End Sub
 
     Private Sub moveforwardtxt_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles moveforwardtxt.DoubleClick
-        ' Stored before the modal dialog opens. Each string equals the clicked control's Name,
-        ' such as "luckdowntxt" rather than the handler's spelling.
+        ' Stored before the modal dialog opens. Each string equals the clicked control's Name.
         getkeymodul.posofkey__keyconfig = "moveforwardtxt"
         getthekey.ShowDialog()
     End Sub
@@ -91,7 +90,7 @@ Public Class KeybordConfigurationForm
         getkeymodul.posofkey__keyconfig = "luckuptxt"
         getthekey.ShowDialog()
     End Sub
-    Private Sub luckkdowntxt_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles luckdowntxt.DoubleClick
+    Private Sub luckdowntxt_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles luckdowntxt.DoubleClick
         getkeymodul.posofkey__keyconfig = "luckdowntxt"
         getthekey.ShowDialog()
     End Sub
