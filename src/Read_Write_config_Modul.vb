@@ -4,7 +4,7 @@ Module Read_Write_config_Modul
     ''' backward, left, right, duck, jump, first fire, second fire, look up, look down, use.
     ''' read_config and read_co read by position, so any change here must be made in both.
     ''' </summary>
-    Public Function write_config()
+    Public Sub write_config()
         ' OpenMode.Output creates or overwrites the file. File number 1 is fixed, so it must not
         ' already be open.
         FileOpen(1, pathofconfig & "/controlconfig.ini", OpenMode.Output)
@@ -31,12 +31,12 @@ Module Read_Write_config_Modul
         WriteLine(1, KeybordConfigurationForm.mainform.usetxt.Text)
         WriteLine(1, KeybordConfigurationForm.mainform.usetxt_code.Text)
         FileClose(1)
-    End Function
+    End Sub
     ''' <summary>
     ''' Fills the form's fields in the same order write_config wrote them. A missing file or fewer
     ''' than 22 fields raises an error.
     ''' </summary>
-    Public Function read_config()
+    Public Sub read_config()
         ' pathofconfig must be set first; it is joined to the file name with a forward slash.
         FileOpen(1, pathofconfig & "/controlconfig.ini", OpenMode.Input)
         Try
@@ -65,5 +65,5 @@ Module Read_Write_config_Modul
         Finally
             FileClose(1)
         End Try
-    End Function
+    End Sub
 End Module

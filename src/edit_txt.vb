@@ -6,64 +6,64 @@ Module edit_txt
     ''' any of the eleven name boxes, including the box being edited, so pressing the current key
     ''' again also shows the notice. A refused key leaves every box unchanged.
     ''' </summary>
-    Function edittxt(ByVal thecode As Integer, ByVal thename As String)
+    Sub edittxt(ByVal thecode As Integer, ByVal thename As String)
         ' Duplicates are found by the name text, not by the code, and the _code boxes are never
         ' compared.
         If KeybordConfigurationForm.mainform.moveforwardtxt.Text = thename Then
             MsgBox("Die von ihnen Gewälte tast ist schon vergeben!", MsgBoxStyle.Information, "Hinweis")
-            Exit Function
+            Exit Sub
         End If
 
         If KeybordConfigurationForm.mainform.movebackwardtxt.Text = thename Then
             MsgBox("Die von ihnen Gewälte tast ist schon vergeben!", MsgBoxStyle.Information, "Hinweis")
-            Exit Function
+            Exit Sub
         End If
 
         If KeybordConfigurationForm.mainform.movelefttxt.Text = thename Then
             MsgBox("Die von ihnen Gewälte tast ist schon vergeben!", MsgBoxStyle.Information, "Hinweis")
-            Exit Function
+            Exit Sub
         End If
 
         If KeybordConfigurationForm.mainform.moverighttxt.Text = thename Then
             MsgBox("Die von ihnen Gewälte tast ist schon vergeben!", MsgBoxStyle.Information, "Hinweis")
-            Exit Function
+            Exit Sub
         End If
 
         If KeybordConfigurationForm.mainform.ducktxt.Text = thename Then
             MsgBox("Die von ihnen Gewälte tast ist schon vergeben!", MsgBoxStyle.Information, "Hinweis")
-            Exit Function
+            Exit Sub
         End If
 
         If KeybordConfigurationForm.mainform.jumptxt.Text = thename Then
             MsgBox("Die von ihnen Gewälte tast ist schon vergeben!", MsgBoxStyle.Information, "Hinweis")
-            Exit Function
+            Exit Sub
         End If
 
         If KeybordConfigurationForm.mainform.firstfiretxt.Text = thename Then
             MsgBox("Die von ihnen Gewälte tast ist schon vergeben!", MsgBoxStyle.Information, "Hinweis")
-            Exit Function
+            Exit Sub
         End If
 
         If KeybordConfigurationForm.mainform.seconfiretxt.Text = thename Then
             MsgBox("Die von ihnen Gewälte tast ist schon vergeben!", MsgBoxStyle.Information, "Hinweis")
-            Exit Function
+            Exit Sub
         End If
 
         If KeybordConfigurationForm.mainform.luckuptxt.Text = thename Then
             MsgBox("Die von ihnen Gewälte tast ist schon vergeben!", MsgBoxStyle.Information, "Hinweis")
-            Exit Function
+            Exit Sub
         End If
 
         If KeybordConfigurationForm.mainform.luckdowntxt.Text = thename Then
             MsgBox("Die von ihnen Gewälte tast ist schon vergeben!", MsgBoxStyle.Information, "Hinweis")
-            Exit Function
+            Exit Sub
         End If
 
         ' A new control needs a check here as well as a case below, or its key can be assigned
         ' twice.
         If KeybordConfigurationForm.mainform.usetxt.Text = thename Then
             MsgBox("Die von ihnen Gewälte tast ist schon vergeben!", MsgBoxStyle.Information, "Hinweis")
-            Exit Function
+            Exit Sub
         End If
 
         ' posofkey__keyconfig must hold one of these control names exactly. Any other value falls
@@ -106,5 +106,5 @@ Module edit_txt
                 KeybordConfigurationForm.mainform.usetxt_code.Text = thecode
         End Select
 
-    End Function
+    End Sub
 End Module

@@ -4,7 +4,7 @@ Module rename_mod
     ''' keyrealname__keyconfig. Codes not listed leave keyrealname__keyconfig unchanged, so it still
     ''' holds the previous name. Nothing is returned.
     ''' </summary>
-    Public Function do_rename()
+    Public Sub do_rename()
         'Das mit den Normalen Tasten
         Select Case GetKeyCode__keyconfig
             ' 96 to 105 are the numpad digits 0 to 9, e.g. 101 gives Numpad_5. They are separate
@@ -169,5 +169,5 @@ Module rename_mod
                 keyrealname__keyconfig = "Rollen"
 
         End Select
-    End Function
+    End Sub
 End Module
