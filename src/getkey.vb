@@ -1,5 +1,4 @@
 Public Class getkey
-    Inherits System.Windows.Forms.Form
 
     Public Sub New()
         MyBase.New()
